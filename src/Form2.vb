@@ -1,7 +1,7 @@
 Imports System.IO
 
 
-Public Class Form1
+Public Class Form2
 
     Dim Picture_Is_Loaded As Boolean = False
     Dim Relative_Path As String = ""
@@ -11,7 +11,7 @@ Public Class Form1
         'If pulic file is downloaded
         If Picture_Is_Loaded = True Then
             Dim Picture_Location As String
-            Picture_Location = ExportTextBox.Text
+            Picture_Location = OpenFileDialog1.FileName
 
             Dim ASCII_Picture As Integer
             Dim Character_Location As Integer
