@@ -1,0 +1,44 @@
+Public Class Form2Tests
+    Implements IDisposable
+
+    Private ReadOnly Folder As String = NewFolder()
+    Private ReadOnly Form As New Form2
+
+    Public Sub New()
+        Form.Show()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Form.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub GetPictureConvertAndExportWriteACharacterAPixel()
+        Dim picture = IO.Path.Combine(Folder, "picture.png")
+        Using image As New Bitmap(3, 2)
+            image.SetPixel(0, 0, Color.Black)
+            image.SetPixel(1, 0, Color.White)
+            image.SetPixel(2, 0, Color.FromArgb(128, 128, 128))
+            For x = 0 To 2
+                image.SetPixel(x, 1, Color.Black)
+            Next
+            image.Save(picture, Imaging.ImageFormat.Png)
+        End Using
+        Dim export = IO.Path.Combine(Folder, "art.txt")
+
+        Click(Form, "GetPictureButton", 0, picture)
+        Assert.Empty(Click(Form, "ConvertButton", 0))
+        Click(Form, "ExportTextButton", 0, export)
+
+        Dim text = Form.Controls("ExportTextBox").Text
+        Assert.Equal("@ =" & vbNewLine & "@@@" & vbNewLine, text)
+        Assert.True(Form.Controls("ExportTextButton").Enabled)
+        Assert.Equal(text, IO.File.ReadAllText(export))
+    End Sub
+
+    <Fact>
+    Public Sub ConvertWithNoPictureSaysSoAndLeavesExportDisabled()
+        Assert.Equal({"No picture loaded"}, Click(Form, "ConvertButton", 1))
+        Assert.False(Form.Controls("ExportTextButton").Enabled)
+    End Sub
+End Class
