@@ -40,3 +40,19 @@ Friend Module Dialogs
         Return IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())).FullName
     End Function
 End Module
+
+' Each test gets its own shown form and its own folder.
+Public MustInherit Class FormTests(Of T As {Form, New})
+    Implements IDisposable
+
+    Protected ReadOnly Folder As String = NewFolder()
+    Protected ReadOnly Form As New T
+
+    Public Sub New()
+        Form.Show()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Form.Dispose()
+    End Sub
+End Class

@@ -1,17 +1,9 @@
 Public Class Form1Tests
-    Implements IDisposable
-
-    Private ReadOnly Folder As String = NewFolder()
-    Private ReadOnly Form As New Form1
+    Inherits FormTests(Of Form1)
 
     Public Sub New()
         ' MyPictures is read from here under Mono, so the icons folder lands in the test's folder.
         Environment.SetEnvironmentVariable("XDG_PICTURES_DIR", Folder)
-        Form.Show()
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        Form.Dispose()
     End Sub
 
     <Fact>

@@ -1,16 +1,5 @@
 Public Class Form2Tests
-    Implements IDisposable
-
-    Private ReadOnly Folder As String = NewFolder()
-    Private ReadOnly Form As New Form2
-
-    Public Sub New()
-        Form.Show()
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        Form.Dispose()
-    End Sub
+    Inherits FormTests(Of Form2)
 
     <Fact>
     Public Sub GetPictureConvertAndExportWriteACharacterAPixel()
