@@ -6,6 +6,10 @@ Public Class Form1
         Return Icon.FromHandle(GALDELIX1.GetHicon)
     End Function ' < ------ Actual icon convert stuff
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        If PictureBox1.Image Is Nothing Then
+            MsgBox("No picture loaded", MsgBoxStyle.Information, "Error!")
+            Exit Sub
+        End If
         ' The bar moves on timer ticks alone: 20 per tick reaches the default maximum of 100 after
         ' five ticks.
         Timer1.Start()
@@ -34,6 +38,7 @@ Public Class Form1
             im.ShowReadOnly = True
             If im.ShowDialog = Windows.Forms.DialogResult.OK Then
                 Dim TGHimage As Bitmap = Bitmap.FromFile(im.FileName) ' < ------ Get image from filepath
+                If PictureBox1.Image IsNot Nothing Then PictureBox1.Image.Dispose()
                 PictureBox1.Image = TGHimage ' < ------ Sets PictureBox image
             End If
         Catch ex As Exception

@@ -31,6 +31,13 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
+    Public Sub ConvertWithNoPictureSaysSoAndSavesNothing()
+        Assert.Equal({"No picture loaded"}, Click(Form, "Button2", 1))
+        Assert.False(IO.Directory.Exists(IO.Path.Combine(Folder, "GALDELIX Icons")))
+        Assert.Equal(0, CType(Form.Controls("ProgressBar1"), ProgressBar).Value)
+    End Sub
+
+    <Fact>
     Public Sub ImportOfAFileThatIsNoPictureSaysErrorAndLeavesTheBox()
         Dim notes = IO.Path.Combine(Folder, "notes.txt")
         IO.File.WriteAllText(notes, "no picture")
