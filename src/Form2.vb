@@ -78,6 +78,7 @@ Public Class Form2
                 'Adds a new line at the end of the row.
                 ASCII_Art = ASCII_Art & vbNewLine
             Next
+            Bitmap_Image.Dispose()
 
             ' This replaces whatever the box held before.
             ExportTextBox.Text = ASCII_Art
@@ -121,14 +122,17 @@ Public Class Form2
 
     Private Sub GetPictureButton_Click(sender As Object, e As EventArgs) Handles GetPictureButton.Click
 
+        Relative_Path = System.IO.Directory.GetParent(Environment.CurrentDirectory).Parent.FullName
+
         If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
             'If public file is to be downloaded
 
             'Loads picture image into the picture edit box
+            Dim Earlier_Image As Image = PictureEditBox.Image
             PictureEditBox.Image = Bitmap.FromFile(OpenFileDialog1.FileName)
+            Earlier_Image.Dispose()
 
-            ' Relative_Path is set only by the export handler. Overwrite is on, so each load
-            ' replaces any earlier generic.jpg.
+            ' Overwrite is on, so each load replaces any earlier generic.jpg.
             My.Computer.FileSystem.CopyFile(OpenFileDialog1.FileName, Relative_Path & "\PICTURES\generic.jpg", True)
 
             ' This is reached only after both the load and the copy succeed. An exception in

@@ -14,8 +14,15 @@ Public Class Form2Tests
             image.Save(picture, Imaging.ImageFormat.Png)
         End Using
         Dim export = IO.Path.Combine(Folder, "art.txt")
-
-        Click(Form, "GetPictureButton", 0, picture)
+        ' The copy goes two levels above the current folder.
+        Dim started = Environment.CurrentDirectory
+        Environment.CurrentDirectory = IO.Directory.CreateDirectory(IO.Path.Combine(Folder, "bin", "Debug")).FullName
+        Try
+            Click(Form, "GetPictureButton", 0, picture)
+        Finally
+            Environment.CurrentDirectory = started
+        End Try
+        Assert.True(IO.File.Exists(IO.Path.Combine(Folder, "PICTURES", "generic.jpg")))
         Assert.Empty(Click(Form, "ConvertButton", 0))
         Click(Form, "ExportTextButton", 0, export)
 
