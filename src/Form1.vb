@@ -1,7 +1,5 @@
 Public Class Form1
     Private Function MakeIcon(ByVal GALDELIX1 As Bitmap, ByVal GALDELIX2 As Size)
-        Dim TGHit As Bitmap = New Bitmap(GALDELIX2.Width, GALDELIX2.Height)
-        TGHit = GALDELIX1
         ' The icon comes only from the bitmap's own pixels through its icon handle.
         Return Icon.FromHandle(GALDELIX1.GetHicon)
     End Function ' < ------ Actual icon convert stuff
