@@ -1,7 +1,7 @@
 Public Class Form1
-    Private Function MakeIcon(ByVal GALDELIX1 As Bitmap, ByVal GALDELIX2 As Size)
+    Private Function MakeIcon(ByVal Picture As Bitmap, ByVal IconSize As Size)
         ' The icon comes only from the bitmap's own pixels through its icon handle.
-        Return Icon.FromHandle(GALDELIX1.GetHicon)
+        Return Icon.FromHandle(Picture.GetHicon)
     End Function ' < ------ Actual icon convert stuff
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         If PictureBox1.Image Is Nothing Then
