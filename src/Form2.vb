@@ -13,7 +13,7 @@ Public Class Form2
             Dim Picture_Location As String
             Picture_Location = OpenFileDialog1.FileName
 
-            Dim ASCII_Picture As Integer
+            Dim Row_Location As Integer
             Dim Character_Location As Integer
             Dim Character As Integer
             Dim ASCII_Art As String = ""
@@ -29,15 +29,15 @@ Public Class Form2
             Bitmap_Image = Image.FromFile(Picture_Location)
 
             'Loop through all pixels of the picture. It first loops through the first row, then loops through the second row activating the first loop each time and so on and so forth
-            For ASCII_Picture = 0 To Bitmap_Image.Height - 1
+            For Row_Location = 0 To Bitmap_Image.Height - 1
                 ' Rows are outer and columns inner, so the text comes out row by row. GetPixel
                 ' takes the column first.
                 For Character_Location = 0 To Bitmap_Image.Width - 1
 
                     'This takes the colour from the selected pixel and
-                    Red_Channel = Bitmap_Image.GetPixel(Character_Location, ASCII_Picture).R
-                    Green_Channel = Bitmap_Image.GetPixel(Character_Location, ASCII_Picture).G
-                    Blue_Channel = Bitmap_Image.GetPixel(Character_Location, ASCII_Picture).B
+                    Red_Channel = Bitmap_Image.GetPixel(Character_Location, Row_Location).R
+                    Green_Channel = Bitmap_Image.GetPixel(Character_Location, Row_Location).G
+                    Blue_Channel = Bitmap_Image.GetPixel(Character_Location, Row_Location).B
 
                     'Here the function calculates an estimate of what the pixel is supposed to look like. The highest white value is 768 and all variables change here into percentages of white.
                     Black_and_White = ((Red_Channel + Green_Channel + Blue_Channel) * 100) / 768
