@@ -134,7 +134,7 @@ Partial Class Form2
         'OpenFileDialog1
         '
         '
-        'Form1
+        'Form2
         '
         Me.ClientSize = New System.Drawing.Size(549, 658)
         Me.Controls.Add(Me.GetPictureButton)
@@ -147,7 +147,7 @@ Partial Class Form2
         Me.Controls.Add(Me.VideoScaleLabel)
         Me.Controls.Add(Me.PictureEditBox)
         Me.Controls.Add(Me.PictureLabel)
-        Me.Name = "Form1"
+        Me.Name = "Form2"
         CType(Me.PictureEditBox, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
         Me.PerformLayout()
