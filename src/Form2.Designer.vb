@@ -25,12 +25,12 @@ Partial Class Form2
         Me.components = New System.ComponentModel.Container()
         Me.PictureLabel = New System.Windows.Forms.Label()
         Me.PictureEditBox = New System.Windows.Forms.PictureBox()
-        Me.VideoScaleLabel = New System.Windows.Forms.Label()
-        Me.VideoScaleTextBox = New System.Windows.Forms.TextBox()
+        Me.SaveTextLabel = New System.Windows.Forms.Label()
+        Me.SaveTextBox = New System.Windows.Forms.TextBox()
         Me.ConvertButton = New System.Windows.Forms.Button()
         Me.ExportTextBox = New System.Windows.Forms.TextBox()
         Me.ExportTextButton = New System.Windows.Forms.Button()
-        Me.VideoLabel = New System.Windows.Forms.Label()
+        Me.VersionLabel = New System.Windows.Forms.Label()
         Me.IconR = New System.Windows.Forms.RadioButton()
         Me.GetPictureButton = New System.Windows.Forms.Button()
         Me.SaveFileDialog1 = New System.Windows.Forms.SaveFileDialog()
@@ -56,21 +56,21 @@ Partial Class Form2
         Me.PictureEditBox.TabIndex = 1
         Me.PictureEditBox.TabStop = False
         '
-        'VideoScaleLabel
+        'SaveTextLabel
         '
-        Me.VideoScaleLabel.AutoSize = True
-        Me.VideoScaleLabel.Location = New System.Drawing.Point(12, 207)
-        Me.VideoScaleLabel.Name = "VideoScaleLabel"
-        Me.VideoScaleLabel.Size = New System.Drawing.Size(56, 13)
-        Me.VideoScaleLabel.TabIndex = 2
-        Me.VideoScaleLabel.Text = "Save Text:"
+        Me.SaveTextLabel.AutoSize = True
+        Me.SaveTextLabel.Location = New System.Drawing.Point(12, 207)
+        Me.SaveTextLabel.Name = "SaveTextLabel"
+        Me.SaveTextLabel.Size = New System.Drawing.Size(56, 13)
+        Me.SaveTextLabel.TabIndex = 2
+        Me.SaveTextLabel.Text = "Save Text:"
         '
-        'VideoScaleTextBox
+        'SaveTextBox
         '
-        Me.VideoScaleTextBox.Location = New System.Drawing.Point(85, 207)
-        Me.VideoScaleTextBox.Name = "VideoScaleTextBox"
-        Me.VideoScaleTextBox.Size = New System.Drawing.Size(55, 20)
-        Me.VideoScaleTextBox.TabIndex = 3
+        Me.SaveTextBox.Location = New System.Drawing.Point(85, 207)
+        Me.SaveTextBox.Name = "SaveTextBox"
+        Me.SaveTextBox.Size = New System.Drawing.Size(55, 20)
+        Me.SaveTextBox.TabIndex = 3
         '
         'ConvertButton
         '
@@ -99,14 +99,14 @@ Partial Class Form2
         Me.ExportTextButton.Text = "Export Text"
         Me.ExportTextButton.UseVisualStyleBackColor = True
         '
-        'VideoLabel
+        'VersionLabel
         '
-        Me.VideoLabel.AutoSize = True
-        Me.VideoLabel.Location = New System.Drawing.Point(402, 183)
-        Me.VideoLabel.Name = "VideoLabel"
-        Me.VideoLabel.Size = New System.Drawing.Size(110, 13)
-        Me.VideoLabel.TabIndex = 7
-        Me.VideoLabel.Text = "Icon Converter 1.0.0.0"
+        Me.VersionLabel.AutoSize = True
+        Me.VersionLabel.Location = New System.Drawing.Point(402, 183)
+        Me.VersionLabel.Name = "VersionLabel"
+        Me.VersionLabel.Size = New System.Drawing.Size(110, 13)
+        Me.VersionLabel.TabIndex = 7
+        Me.VersionLabel.Text = "Icon Converter 1.0.0.0"
         '
         'IconR
         '
@@ -139,12 +139,12 @@ Partial Class Form2
         Me.ClientSize = New System.Drawing.Size(549, 658)
         Me.Controls.Add(Me.GetPictureButton)
         Me.Controls.Add(Me.IconR)
-        Me.Controls.Add(Me.VideoLabel)
+        Me.Controls.Add(Me.VersionLabel)
         Me.Controls.Add(Me.ExportTextButton)
         Me.Controls.Add(Me.ExportTextBox)
         Me.Controls.Add(Me.ConvertButton)
-        Me.Controls.Add(Me.VideoScaleTextBox)
-        Me.Controls.Add(Me.VideoScaleLabel)
+        Me.Controls.Add(Me.SaveTextBox)
+        Me.Controls.Add(Me.SaveTextLabel)
         Me.Controls.Add(Me.PictureEditBox)
         Me.Controls.Add(Me.PictureLabel)
         Me.Name = "Form2"
@@ -155,12 +155,12 @@ Partial Class Form2
     End Sub
     Friend WithEvents PictureLabel As System.Windows.Forms.Label
     Friend WithEvents PictureEditBox As System.Windows.Forms.PictureBox
-    Friend WithEvents VideoScaleLabel As System.Windows.Forms.Label
-    Friend WithEvents VideoScaleTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents SaveTextLabel As System.Windows.Forms.Label
+    Friend WithEvents SaveTextBox As System.Windows.Forms.TextBox
     Friend WithEvents ConvertButton As System.Windows.Forms.Button
     Friend WithEvents ExportTextBox As System.Windows.Forms.TextBox
     Friend WithEvents ExportTextButton As System.Windows.Forms.Button
-    Friend WithEvents VideoLabel As System.Windows.Forms.Label
+    Friend WithEvents VersionLabel As System.Windows.Forms.Label
     Friend WithEvents IconR As System.Windows.Forms.RadioButton
     Friend WithEvents GetPictureButton As System.Windows.Forms.Button
     Friend WithEvents SaveFileDialog1 As System.Windows.Forms.SaveFileDialog

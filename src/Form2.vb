@@ -93,7 +93,7 @@ Public Class Form2
 
     End Sub
 
-    Private Sub VideoScaleLabel_Click(sender As Object, e As EventArgs)
+    Private Sub SaveTextLabel_Click(sender As Object, e As EventArgs)
         If IconR.Checked = True Then
 
         End If
@@ -104,7 +104,7 @@ Public Class Form2
         ' Two levels above the current directory. For example, C:\App\bin\Debug gives C:\App.
         Relative_Path = System.IO.Directory.GetParent(Environment.CurrentDirectory).Parent.FullName
 
-        If SaveFileDialog1.ShowDialog(VideoScaleTextBox) = Windows.Forms.DialogResult.OK Then
+        If SaveFileDialog1.ShowDialog(SaveTextBox) = Windows.Forms.DialogResult.OK Then
 
             'Create a file
             Dim Export_Text_File As IO.StreamWriter
